@@ -1,0 +1,64 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents KryptonLinkLabel1 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonLabel15 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel18 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel19 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents KryptonButton2 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents lblOnlineAktivace As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage4 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents KryptonGroup15 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonTextBox2 As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonHeader15 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents ButtonSpecAny4 As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents KryptonGroup17 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents WebBrowser2 As System.Windows.Forms.WebBrowser
+    Friend WithEvents KryptonPalette1 As ComponentFactory.Krypton.Toolkit.KryptonPalette
+    Friend WithEvents bgSlot1 As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents tempTrans1 As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents hbtnSlot1 As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents KryptonLabel28 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel27 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonButton3 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents lblCpuS As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblCpuP As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbCpuSec As ComponentFactory.Krypton.Toolkit.KryptonNumericUpDown
+    Friend WithEvents tbCpuProc As ComponentFactory.Krypton.Toolkit.KryptonNumericUpDown
+    Friend WithEvents KryptonLabel20 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel21 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel22 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel23 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents rbCPU As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents chbtnMonitorV As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents chbtnMonitorZ As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents lblErrorLog As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnSave2 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnOpen1 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents lblUpř3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblUpř2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblUpř1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbUpř3 As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents tbUpř2 As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents tbUpř1 As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonLabel24 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel25 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel26 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbDatumČas As ComponentFactory.Krypton.Toolkit.KryptonMaskedTextBox
+    Friend WithEvents tbCdSec As ComponentFactory.Krypton.Toolkit.KryptonMaskedTextBox
+    Friend WithEvents tbCdMin As ComponentFactory.Krypton.Toolkit.KryptonMaskedTextBox
+    Friend WithEvents tbCdHour As ComponentFactory.Krypton.Toolkit.KryptonMaskedTextBox
+    Friend WithEvents tbDatumDatum As ComponentFactory.Krypton.Toolkit.KryptonMaskedTextBox
+    Friend WithEvents tbČasČas As ComponentFactory.Krypton.Toolkit.KryptonMaskedTextBox
+    Friend WithEvents rbCountDown As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents rbDateAndTime As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents rbTime As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents lblPopisAkce As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents chbtnInternet As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents chbtnUpload As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+
+End Class
