@@ -102,9 +102,9 @@ Partial Class Form1
         Me.chbtnUspat.Size = New System.Drawing.Size(56, 75)
         Me.chbtnUspat.StateCheckedNormal.Back.Color1 = System.Drawing.Color.White
         Me.chbtnUspat.StateCheckedNormal.Back.Color2 = System.Drawing.Color.White
-        Me.chbtnUspat.StateCheckedNormal.Border.DrawBorders = CType(((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.chbtnUspat.StateCheckedNormal.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
                         Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
-                        Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
+                        Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.chbtnUspat.StateCheckedPressed.Back.Color1 = System.Drawing.Color.White
         Me.chbtnUspat.StateCheckedPressed.Back.Color2 = System.Drawing.Color.White
         Me.chbtnUspat.StateCheckedTracking.Back.Color1 = System.Drawing.Color.White

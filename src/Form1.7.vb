@@ -30,7 +30,7 @@ Partial Public Class Form1
             '======================================================
             '###############------DATUM A ČAS------####################
             '======================================================
-            Dim den As String = Day(Now)
+            Dim den As String = DateAndTime.Day(Now)
             ' Day and month are padded to two digits so they match the "dd,MM,yyyy" text in
             ' tbDatumDatum. For example, day 7 becomes "07".
             Dim měsíc As String = Month(Now)

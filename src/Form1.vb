@@ -28,6 +28,16 @@ Partial Public Class Form1
     Private AxWindowsMediaPlayer1 As New WindowsMediaPlayer
     Public iniTask As New IniReader(My.Application.Info.DirectoryPath & "\Task.ini")
     Dim povolitStart As Boolean = True
+    Public netverze As String
+    Dim processStart As Process
+    Private Shadows handle As IntPtr
+
+    Private Declare Function SendMessage Lib "user32" (ByVal hWnd As Integer, ByVal Msg As UInteger, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+    Private Declare Function GetDesktopWindow Lib "user32" () As Integer
+    Private Declare Function CreateWaitableTimer Lib "kernel32" (ByVal lpTimerAttributes As IntPtr, ByVal bManualReset As Boolean, ByVal lpTimerName As String) As IntPtr
+    Private Declare Function SetWaitableTimer Lib "kernel32" (ByVal hTimer As IntPtr, ByRef pDueTime As Long, ByVal lPeriod As Integer, ByVal pfnCompletionRoutine As TimerCompleteDelegate, ByVal lpArgToCompletionRoutine As IntPtr, ByVal fResume As Boolean) As Boolean
+    Private Declare Function SleepEx Lib "kernel32" (ByVal dwMilliseconds As UInteger, ByVal bAlertable As Boolean) As UInteger
+    Private Declare Function CloseHandle Lib "kernel32" (ByVal hObject As IntPtr) As Boolean
 
     Public Sub New()
         InitializeComponent()
