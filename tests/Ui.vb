@@ -73,6 +73,11 @@ Public Module Ui
         Loop
     End Sub
 
+    ''' <summary>Clicks a control that has no PerformClick, such as a link label.</summary>
+    Public Sub ClickOn(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Reads a private field of the form, such as AktivníÚloha.</summary>
     Public Function FieldOf(ByVal form As Form1, ByVal name As String) As Object
         Return GetType(Form1).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
