@@ -1,0 +1,34 @@
+Imports Gold_TimeOff.workIni
+
+Public Class SettingsTests
+
+    <Fact>
+    Public Sub SettingsTabAppliesEachSettingAndWritesItToSetIni()
+        Dim form As Form1 = NewForm()
+        ' Opening the tab loads Opac (100 when missing) into the track bar; before the activation
+        ' check has run (aktivováno = -1) that change is neither applied nor written.
+        form.XtraTabControl1.SelectedTabPageIndex = 3
+        Assert.Equal(100, form.tbPrůhlednost.Value)
+        Assert.Null(New IniReader(SetIni).ReadString("General", "Opac", Nothing))
+
+        form.KontrolaAktivace()
+        form.tbPrůhlednost.Value = 60
+        form.chbOnTop.Checked = True
+        form.chbGrEff.Checked = False
+        Assert.Equal(0.6, form.Opacity, 2)
+        Assert.True(form.TopMost)
+        Dim ini As New IniReader(SetIni)
+        Assert.Equal(60, ini.ReadInteger("General", "Opac", 0))
+        Assert.True(ini.ReadBoolean("General", "OnTop", False))
+        Assert.False(ini.ReadBoolean("General", "GrEff", True))
+
+        ' Mono raises Load again when ShowInTaskbar changes on a shown window, and Load re-reads
+        ' the OnTask still in set.ini, undoing the change; on a hidden window it does not.
+        form.Hide()
+        form.chbOnTask.Checked = False
+        Assert.False(form.ShowInTaskbar)
+        Assert.False(New IniReader(SetIni).ReadBoolean("General", "OnTask", True))
+        form.Dispose()
+    End Sub
+
+End Class
