@@ -1,9 +1,14 @@
 Public Class ConditionTests
+    Implements IDisposable
 
     Private ReadOnly shutdownLog As String = Path.Combine(Path.GetTempPath(), "shutdown-" & Guid.NewGuid().ToString("N") & ".log")
 
     Public Sub New()
         Environment.SetEnvironmentVariable("SHUTDOWN_LOG", shutdownLog)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        File.Delete(shutdownLog)
     End Sub
 
     Private Function Planning() As Form1
