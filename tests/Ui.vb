@@ -13,6 +13,10 @@ Public Module Ui
 
     ''' <summary>A shown Form1 with its self-running timers off, after any INI text given.</summary>
     Public Function NewForm(Optional setIniText As String = Nothing, Optional taskIniText As String = Nothing) As Form1
+        ' A form left open by a failed test would answer for this one.
+        For Each leftover As Form In Application.OpenForms.Cast(Of Form).ToList()
+            leftover.Dispose()
+        Next
         File.Delete(SetIni) : File.Delete(TaskIni)
         If setIniText IsNot Nothing Then File.WriteAllText(SetIni, setIniText)
         If taskIniText IsNot Nothing Then File.WriteAllText(TaskIni, taskIniText)
