@@ -32,7 +32,7 @@ Partial Public Class Form1
     Dim processStart As Process
     Private Shadows handle As IntPtr
 
-    Private Declare Function SendMessage Lib "user32" (ByVal hWnd As Integer, ByVal Msg As UInteger, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+    Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hWnd As Integer, ByVal Msg As UInteger, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
     Private Declare Function GetDesktopWindow Lib "user32" () As Integer
     Private Declare Function CreateWaitableTimer Lib "kernel32" (ByVal lpTimerAttributes As IntPtr, ByVal bManualReset As Boolean, ByVal lpTimerName As String) As IntPtr
     Private Declare Function SetWaitableTimer Lib "kernel32" (ByVal hTimer As IntPtr, ByRef pDueTime As Long, ByVal lPeriod As Integer, ByVal pfnCompletionRoutine As TimerCompleteDelegate, ByVal lpArgToCompletionRoutine As IntPtr, ByVal fResume As Boolean) As Boolean
