@@ -31,4 +31,35 @@ Public Class ActivationLockTests
         form.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub OfflineWrongKeyOrMalformedInputIsRefusedAndLeavesProgramUnactivated()
+        Dim form As Form1 = NewForm()
+        ' The update check the page runs gets no answer: its proxy is a closed port on 127.0.0.1.
+        Dim proxyBefore As IWebProxy = WebRequest.DefaultWebProxy
+        Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        probe.Start() : probe.Stop()
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & CType(probe.LocalEndpoint, IPEndPoint).Port)
+        Try
+            form.XtraTabControl1.SelectedTabPageIndex = 5
+            WaitFor(Function() Not form.bgwAktualizace.IsBusy)
+            Tick(form.timStavProgramu)
+            Assert.True(form.tbActOverMail.Enabled AndAlso form.tbActOverKlic.Enabled AndAlso form.btnUložitKlíč.Enabled)
+            Assert.Equal("0000-0000-0000-0000", form.tbActOverKlic.Mask)
+
+            form.tbActOverMail.Text = "jan.novak@example.cz"
+            form.tbActOverKlic.Text = "1111-1111-1111-1111" ' not the key for this e-mail
+            Assert.Equal({"Chybný aktivační klíč"}, Answer(Sub() form.btnUložitKlíč.PerformClick()))
+            Tick(form.timOProgramu)
+            Assert.True(form.btnUložitKlíč.Enabled)
+            form.tbActOverMail.Text = ""
+            Assert.Equal({"Chyba ve vstupních datech. Zadejte je prosím znovu."}, Answer(Sub() form.btnUložitKlíč.PerformClick()))
+            Tick(form.timOProgramu)
+            Assert.Equal(0, CInt(form.aktivováno))
+            Assert.Null(form.ini.ReadString("Activate", "Key", Nothing))
+        Finally
+            WebRequest.DefaultWebProxy = proxyBefore
+            form.Dispose()
+        End Try
+    End Sub
+
 End Class
