@@ -353,8 +353,8 @@ Partial Public Class Form1
             lblUpř2.Text = "Cesta pro uložení"
             lblUpř3.Text = "Upřesnění"
             AktivníÚloha(0) = "Download"
-            btnOpen1.Enabled = True
-            btnSave2.Enabled = False
+            btnOpen1.Enabled = False
+            btnSave2.Enabled = True
             SaveFileDialog1.Filter = "Všechny soubory (*.*)|*.*"
         End If
     End Sub

@@ -113,7 +113,7 @@ Partial Public Class Form1
         End If
 
         'kontrola upřesnění 1
-        If lblUpř1.Text = "Cesta k souboru" Or lblUpř1.Text = "Cesta k programu" Or lblUpř1.Text = "Soubor k odeslání" Then
+        If lblUpř1.Text = "Cesta k souboru" Or lblUpř1.Text = "Cesta k programu" Or lblUpř1.Text = "Soubor pro odeslání" Then
             ' For these three detail kinds the path must name an existing file. Any other enabled
             ' detail box must simply not be empty; a disabled box is not checked.
             If My.Computer.FileSystem.FileExists(tbUpř1.Text) = False Then
