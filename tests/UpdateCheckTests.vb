@@ -41,6 +41,7 @@ Friend Class WebStandIn
         server.Dispose()
         WebRequest.DefaultWebProxy = proxyBefore
         Directory.Delete(Folder, True)
+        File.Delete(Path.Combine(AppDir, "dwn.txt"))
     End Sub
 
 End Class
