@@ -123,4 +123,20 @@ Public Class ActionTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub ScreenSaverAndWakeUpReportTheirFailedWindowsCallAndUnlockTheForm()
+        ' GetDesktopWindow and the kernel32 waitable timer are Windows DLL calls, not to be had here.
+        For Each choose As Func(Of Form1, KryptonCheckButton) In {Function(f As Form1) f.chbtnSpořič, Function(f As Form1) f.chbtnProbudit}
+            Dim form As Form1 = Planning(choose)
+            form.tbUpř1.Text = "5"
+            Dim shown As List(Of String) = StartAndFire(form)
+            Assert.Single(shown)
+            Assert.StartsWith("Chyba: ", shown(0))
+            Assert.True(form.btnStart.Enabled)
+            Assert.True(form.chbtnVypnout.Enabled)
+            Assert.False(form.tbUpř1.ReadOnly)
+            form.Dispose()
+        Next
+    End Sub
+
 End Class
