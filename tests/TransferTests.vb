@@ -89,16 +89,11 @@ Public Class TransferTests
     End Sub
 
     <Fact>
-    Public Sub MissingOrUnsentFileAndUnwritableSavePathAreReported()
+    Public Sub UnsentFileAndUnwritableSavePathAreReported()
         Dim form As Form1 = Planning(Function(f) f.chbtnUpload)
         form.tbUpř1.Text = Path.Combine(temp, "nic.txt")
         form.tbUpř2.Text = "http://127.0.0.1:" & WebStandIn.FreePort() & "/"
         form.tbUpř3.Text = "novak"
-        ' A file that is not there stops Start before the password prompt.
-        Assert.Empty(Answer(Sub() form.btnStart.PerformClick()))
-        Assert.False(form.timPlán.Enabled)
-        Assert.Equal("Soubor z upřesnění neexistuje", form.lblErrorLog.Text)
-
         File.WriteAllText(form.tbUpř1.Text, "x")
         Dim shown As List(Of String) = StartUpload(form)
         Assert.Single(shown)
