@@ -11,17 +11,6 @@ Public Class ActionTests
         Directory.Delete(folder, True)
     End Sub
 
-    ''' <summary>The planning page with the action chosen and a 5 s countdown filled in.</summary>
-    Private Shared Function Planning(ByVal choose As Func(Of Form1, KryptonCheckButton)) As Form1
-        Dim form As Form1 = NewForm()
-        form.aktivováno = 1
-        form.XtraTabControl1.SelectedTabPageIndex = 1
-        choose(form).PerformClick()
-        form.rbCountDown.Checked = True
-        form.tbCdSec.Text = "5"
-        Return form
-    End Function
-
     ''' <summary>Starts the task and ticks the countdown down to its firing; returns the messages shown.</summary>
     Private Shared Function StartAndFire(ByVal form As Form1) As List(Of String)
         form.btnStart.PerformClick()
@@ -31,7 +20,7 @@ Public Class ActionTests
 
     <Fact>
     Public Sub MsgboxShowsItsText()
-        Dim form As Form1 = Planning(Function(f) f.chbtnZpráva)
+        Dim form As Form1 = ExtendedTask(Function(f) f.chbtnZpráva)
         form.tbUpř1.Text = "Čas jít spát"
         Assert.Equal({"Čas jít spát"}, StartAndFire(form))
         Assert.False(form.timPlán.Enabled)
@@ -44,7 +33,7 @@ Public Class ActionTests
         Dim marker As String = Path.Combine(folder, "pid")
         File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo $$ > ""$1""" & vbLf & "exec sleep 300" & vbLf)
         Process.Start("chmod", "+x " & script).WaitForExit()
-        Dim form As Form1 = Planning(Function(f) f.chbtnSpustit)
+        Dim form As Form1 = ExtendedTask(Function(f) f.chbtnSpustit)
         form.tbUpř1.Text = script
         form.tbUpř2.Text = marker
         form.tbUpř3.Text = "1"
@@ -72,7 +61,7 @@ Public Class ActionTests
     Public Sub HudbaShowsThePlayerPanelWithWorkingButtons()
         Dim song As String = Path.Combine(folder, "Ukolebavka.wav")
         WriteWav(song, 75)
-        Dim form As Form1 = Planning(Function(f) f.chbtnHudba)
+        Dim form As Form1 = ExtendedTask(Function(f) f.chbtnHudba)
         form.tbUpř1.Text = song
         Assert.Empty(StartAndFire(form))
         Dim player As WindowsMediaPlayer = FieldOf(form, "AxWindowsMediaPlayer1")
@@ -115,7 +104,7 @@ Public Class ActionTests
     <Fact>
     Public Sub MonitorOffAndOnReachSendMessageWithoutError()
         For Each choose As Func(Of Form1, KryptonCheckButton) In {Function(f As Form1) f.chbtnMonitorV, Function(f As Form1) f.chbtnMonitorZ}
-            Dim form As Form1 = Planning(choose)
+            Dim form As Form1 = ExtendedTask(choose)
             Assert.Empty(StartAndFire(form))
             Assert.False(form.timPlán.Enabled)
             Assert.True(form.XtraTabControl1.TabPages(0).PageEnabled)
@@ -127,7 +116,7 @@ Public Class ActionTests
     Public Sub ScreenSaverAndWakeUpReportTheirFailedWindowsCallAndUnlockTheForm()
         ' GetDesktopWindow and the kernel32 waitable timer are Windows DLL calls, not to be had here.
         For Each choose As Func(Of Form1, KryptonCheckButton) In {Function(f As Form1) f.chbtnSpořič, Function(f As Form1) f.chbtnProbudit}
-            Dim form As Form1 = Planning(choose)
+            Dim form As Form1 = ExtendedTask(choose)
             form.tbUpř1.Text = "5"
             Dim shown As List(Of String) = StartAndFire(form)
             Assert.Single(shown)

@@ -14,17 +14,6 @@ Public Class TransferTests
         Directory.Delete(temp, True)
     End Sub
 
-    ''' <summary>The planning page with an extended action chosen (past the lock) and a 5 s countdown.</summary>
-    Private Shared Function Planning(ByVal action As Func(Of Form1, ComponentFactory.Krypton.Toolkit.KryptonCheckButton)) As Form1
-        Dim form As Form1 = NewForm()
-        form.XtraTabControl1.SelectedTabPageIndex = 1
-        form.aktivováno = 1
-        action(form).PerformClick()
-        form.rbCountDown.Checked = True
-        form.tbCdSec.Text = "5"
-        Return form
-    End Function
-
     ''' <summary>Starts with the password typed into the prompt, lets the countdown fire and returns the texts shown.</summary>
     Private Shared Function StartUpload(ByVal form As Form1) As List(Of String)
         form.tbCdSec.Text = "5"
@@ -39,7 +28,7 @@ Public Class TransferTests
         Using web As New WebStandIn
             web.Serve("127.0.0.1", "data/zpráva.txt", "Ahoj z internetu")
             Dim saved As String = Path.Combine(temp, "stažený.txt")
-            Dim form As Form1 = Planning(Function(f) f.chbtnDownload)
+            Dim form As Form1 = ExtendedTask(Function(f) f.chbtnDownload)
             Assert.Equal("Download", CType(FieldOf(form, "AktivníÚloha"), String())(0))
             ' The save dialog fills the save path (tbUpř2); the open dialog would fill the address.
             Assert.True(form.btnSave2.Enabled)
@@ -75,7 +64,7 @@ Public Class TransferTests
                     received = New StreamReader(context.Request.InputStream).ReadToEnd()
                     context.Response.Close()
                 End Sub)
-            Dim form As Form1 = Planning(Function(f) f.chbtnUpload)
+            Dim form As Form1 = ExtendedTask(Function(f) f.chbtnUpload)
             form.tbUpř1.Text = sent
             form.tbUpř2.Text = "http://127.0.0.1:" & port & "/prijem/"
             form.tbUpř3.Text = "novak"
@@ -90,7 +79,7 @@ Public Class TransferTests
 
     <Fact>
     Public Sub UnsentFileAndUnwritableSavePathAreReported()
-        Dim form As Form1 = Planning(Function(f) f.chbtnUpload)
+        Dim form As Form1 = ExtendedTask(Function(f) f.chbtnUpload)
         form.tbUpř1.Text = Path.Combine(temp, "nic.txt")
         form.tbUpř2.Text = "http://127.0.0.1:" & WebStandIn.FreePort() & "/"
         form.tbUpř3.Text = "novak"

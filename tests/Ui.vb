@@ -28,6 +28,20 @@ Public Module Ui
         Return form
     End Function
 
+    ''' <summary>
+    ''' The planning page past the activation lock (set by the test's own call) with the action
+    ''' chosen and a 5 s countdown filled in.
+    ''' </summary>
+    Public Function ExtendedTask(ByVal choose As Func(Of Form1, ComponentFactory.Krypton.Toolkit.KryptonCheckButton)) As Form1
+        Dim form As Form1 = NewForm()
+        form.aktivováno = 1
+        form.XtraTabControl1.SelectedTabPageIndex = 1
+        choose(form).PerformClick()
+        form.rbCountDown.Checked = True
+        form.tbCdSec.Text = "5"
+        Return form
+    End Function
+
     ''' <summary>Raises a timer's Tick as its interval would.</summary>
     Public Sub Tick(ByVal timer As System.Windows.Forms.Timer, Optional ByVal times As Integer = 1)
         Dim onTick As MethodInfo = GetType(System.Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance)
