@@ -36,9 +36,7 @@ Public Class ActivationLockTests
         Dim form As Form1 = NewForm()
         ' The update check the page runs gets no answer: its proxy is a closed port on 127.0.0.1.
         Dim proxyBefore As IWebProxy = WebRequest.DefaultWebProxy
-        Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
-        probe.Start() : probe.Stop()
-        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & CType(probe.LocalEndpoint, IPEndPoint).Port)
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & WebStandIn.FreePort())
         Try
             form.XtraTabControl1.SelectedTabPageIndex = 5
             WaitFor(Function() Not form.bgwAktualizace.IsBusy)
