@@ -22,12 +22,16 @@ Public Class SettingsTests
         Assert.True(ini.ReadBoolean("General", "OnTop", False))
         Assert.False(ini.ReadBoolean("General", "GrEff", True))
 
-        ' Mono raises Load again when ShowInTaskbar changes on a shown window, and Load re-reads
-        ' the OnTask still in set.ini, undoing the change; on a hidden window it does not.
-        form.Hide()
         form.chbOnTask.Checked = False
+        Application.DoEvents()
         Assert.False(form.ShowInTaskbar)
+        Assert.False(form.chbOnTask.Checked)
         Assert.False(New IniReader(SetIni).ReadBoolean("General", "OnTask", True))
+        form.chbOnTask.Checked = True
+        Application.DoEvents()
+        Assert.True(form.ShowInTaskbar)
+        Assert.True(form.Visible)
+        Assert.True(New IniReader(SetIni).ReadBoolean("General", "OnTask", False))
         form.Dispose()
     End Sub
 

@@ -9,6 +9,24 @@ Namespace ComponentFactory.Krypton.Toolkit
         Inherits Form
 
         Public ReadOnly Property StateCommon As New PaletteTriple
+
+        Private loaded, creating, loadDue As Boolean
+
+        ' Windows raises Load once a form, when its handle is made; Mono raises it while the handle
+        ' is still being made (a handle made anew in Load is then lost) and again with each new one.
+        Protected Overrides Sub CreateHandle()
+            creating = True
+            MyBase.CreateHandle()
+            creating = False
+            If loadDue Then loadDue = False : OnLoad(EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            If loaded Then Return
+            If creating Then loadDue = True : Return
+            loaded = True
+            MyBase.OnLoad(e)
+        End Sub
     End Class
 
     Public Class KryptonPanel
