@@ -17,6 +17,7 @@ Partial Public Class Form1
                 netverze = LineInput(1)
                 FileClose(1)
             Catch ex As Exception
+                FileClose(1)
                 netverze = "0.01"
             End Try
         Catch ex As Exception
@@ -70,12 +71,12 @@ Partial Public Class Form1
             btnAktualizovat.Text = "Kontrolu nelze dokončit"
         ElseIf netverze = "0.01" Then
             btnAktualizovat.Text = "Kontrolu nelze dokončit"
-        ElseIf netverze > pcverze Then
+        ElseIf Val(netverze) > Val(pcverze) Then
             Aktualizovat = 1
             SlideAktualizace.Images.Add(My.Resources.Gen_ko_2)
             SlideAktual_img.Images.Add(My.Resources.Gen_ko_2)
             btnAktualizovat.Text = "Novější verze uvolněna"
-        ElseIf netverze < pcverze Then
+        ElseIf Val(netverze) <= Val(pcverze) Then
             Aktualizovat = 0
             SlideAktualizace.Images.Add(My.Resources.Gen_ok_2)
             SlideAktual_img.Images.Add(My.Resources.Gen_ok_2)
@@ -323,7 +324,7 @@ Partial Public Class Form1
     Private Sub brnAktualizovat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAktualizovat.Click
         Try
             Dim newweb As New WebBrowser
-            newweb.Url = New Uri("http://vendor.example/download/gto.exe")
+            newweb.Url = New Uri("https://vendor.example/download/gto.exe")
         Catch ex As Exception
             ComponentFactory.Krypton.Toolkit.KryptonMessageBox.Show("Chyba: " & ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -437,7 +437,7 @@ Partial Public Class Form1
     Private Sub btnOpen1_Click(sender As Object, e As EventArgs)
         If btnOpen1.Text = "Otevřít" Then
             OpenFileDialog1.ShowDialog()
-            tbUpř2.Text = OpenFileDialog1.FileName
+            tbUpř1.Text = OpenFileDialog1.FileName
         Else
             SaveFileDialog1.ShowDialog()
             tbUpř2.Text = SaveFileDialog1.FileName

@@ -72,8 +72,7 @@ Partial Public Class Form1
             If tbCdMin.Text = "" Then tbCdMin.Text = 0
 
             If tbCdSec.Text = "" Then tbCdSec.Text = 0
-            ' If any box is not numeric, the empty catch below ends the countdown check with no
-            ' message added, and slot 4 keeps its earlier value.
+            ' If any box is not numeric, the catch below logs the message.
             Try
 
                 Dim CountdownSeconds As Integer
@@ -98,7 +97,7 @@ Partial Public Class Form1
                 ' Totals of 0 to 4 seconds are rejected.
                 If CountdownSeconds < 5 Then lblErrorLog.Text = lblErrorLog.Text & vbNewLine & "Plán musí mít alespoň 5 sekund"
             Catch ex As Exception
-
+                lblErrorLog.Text = lblErrorLog.Text & vbNewLine & "Odpočet je chybně zadán"
             End Try
         ElseIf rbCPU.Checked Then
             ' The entered values are copied to labels, which replace the spin boxes once the task
@@ -142,11 +141,12 @@ Partial Public Class Form1
             End Try
 
         ElseIf AktivníÚloha(0) = "Upload" Then
-            ' On a failed check the upload branch leaves the sub here, so the password prompt
-            ' below is only reached when nothing has been logged so far.
+            ' On a failed check the upload branch shows the log and leaves the sub here, so the
+            ' password prompt below is only reached when nothing has been logged so far.
             If Not (lblErrorLog.Text.Length < 8 & vbNewLine) Then
                 lblErrorLog.Text = lblErrorLog.Text.Replace("Error:" & vbNewLine, "")
                 KryptonGroup2.StateCommon.Border.Color1 = Color.Red
+                lblErrorLog.Visible = True : KryptonLinkLabel5.Visible = True : KryptonLabel31.Visible = True
                 Exit Sub
             Else
                 UploadHeslo = KryptonInputBox.Show("Zadejte heslo pro upload")
@@ -154,12 +154,14 @@ Partial Public Class Form1
 
         ElseIf AktivníÚloha(0) = "Download" Then
             Dim SouborProtest As New ComponentFactory.Krypton.Toolkit.KryptonRichTextBox
-            ' The save path is tested by writing an empty plain-text file there and deleting it
-            ' permanently. Any file already at that path is replaced and then removed. A path that
-            ' cannot be written ends in the message.
+            ' A new save path is tested by writing an empty plain-text file there and deleting it
+            ' permanently; a file already at that path is left as it is. A path that cannot be
+            ' written ends in the message.
             Try
-                SouborProtest.SaveFile(tbUpř2.Text, RichTextBoxStreamType.PlainText)
-                My.Computer.FileSystem.DeleteFile(tbUpř2.Text, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                If Not My.Computer.FileSystem.FileExists(tbUpř2.Text) Then
+                    SouborProtest.SaveFile(tbUpř2.Text, RichTextBoxStreamType.PlainText)
+                    My.Computer.FileSystem.DeleteFile(tbUpř2.Text, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                End If
             Catch ex As Exception
                 lblErrorLog.Text = lblErrorLog.Text & vbNewLine & "Cesta pro uložení souboru je neplatná"
             End Try
@@ -189,8 +191,8 @@ Partial Public Class Form1
         ElseIf AktivníÚloha(0) = "Program" Then
             ' A lone "0" is cleared to an empty box, and an empty box is accepted as it is. Any
             ' other text must convert to an Integer or the countdown message is logged.
-            If tbUpř3.Text.Length = 1 Then
-                If tbUpř3.Text = 0 Then tbUpř3.Text = ""
+            If tbUpř3.Text = "0" Then
+                tbUpř3.Text = ""
             ElseIf tbUpř3.Text.Length = 0 Then
             Else
                 Try

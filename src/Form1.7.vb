@@ -441,10 +441,9 @@ Partial Public Class Form1
             timWakeup.Enabled = False
             KryptonMessageBox.Show(RichTextBox1.Text, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             btnStop_Click(Nothing, Nothing)
-        End If
-        ' Each tick shortens the next wait through 2500, 2000, 1500 and 1000 ms, then waits 3500
-        ' ms. The tick after that gives up. Starting from 2500 ms, that is five reads over 10.5 s.
-        If timWakeup.Interval = 2500 Then
+        ElseIf timWakeup.Interval = 2500 Then
+            ' Each tick shortens the next wait through 2500, 2000, 1500 and 1000 ms, then waits 3500
+            ' ms. The tick after that gives up. Starting from 2500 ms, that is five reads over 10.5 s.
             timWakeup.Interval = 2000
         ElseIf timWakeup.Interval = 2000 Then
             timWakeup.Interval = 1500

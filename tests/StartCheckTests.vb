@@ -86,8 +86,10 @@ Public Class StartCheckTests
 
         form.chbtnSpustit.PerformClick()
         form.tbUpř1.Text = missing
-        form.tbUpř3.Text = "deset"
-        Assert.Equal("Soubor z upřesnění neexistuje" & vbNewLine & "Odpočet ukončení programu je chybný", StartAndReadLog(form))
+        For Each minutes As String In {"deset", "x"}
+            form.tbUpř3.Text = minutes
+            Assert.Equal("Soubor z upřesnění neexistuje" & vbNewLine & "Odpočet ukončení programu je chybný", StartAndReadLog(form))
+        Next
         form.Dispose()
     End Sub
 
@@ -102,8 +104,7 @@ Public Class StartCheckTests
         form.tbUpř2.Text = "ftp://127.0.0.1/upload/soubor.mp3"
         form.tbUpř3.Text = "uživatel"
         Dim shown As List(Of String) = Answer(Sub() form.btnStart.PerformClick())
-        ' No password box: the check stops the start first. (The Upload branch leaves before the
-        ' log is made visible, so only its text is read here.)
+        ' No password box: the check stops the start first.
         Assert.Empty(shown)
         Assert.False(form.timPlán.Enabled)
         Assert.Equal("Soubor z upřesnění neexistuje", form.lblErrorLog.Text)

@@ -78,7 +78,7 @@ Public Class TransferTests
     End Sub
 
     <Fact>
-    Public Sub UnsentFileAndUnwritableSavePathAreReported()
+    Public Sub UnsentFileAndUnwritableSavePathAreReportedAndAnExistingFileIsKept()
         Dim form As Form1 = ExtendedTask(Function(f) f.chbtnUpload)
         form.tbUpř1.Text = Path.Combine(temp, "nic.txt")
         form.tbUpř2.Text = "http://127.0.0.1:" & WebStandIn.FreePort() & "/"
@@ -96,6 +96,14 @@ Public Class TransferTests
         Assert.False(form.timPlán.Enabled)
         Assert.Equal("Cesta pro uložení souboru je neplatná", form.lblErrorLog.Text)
         Assert.True(form.lblErrorLog.Visible)
+
+        Dim kept As String = Path.Combine(temp, "dřívější.txt")
+        File.WriteAllText(kept, "dřívější obsah")
+        form.tbUpř1.Text = ""
+        form.tbUpř2.Text = kept
+        form.btnStart.PerformClick()
+        Assert.Equal("Potřebné upřesnění je prázdné", form.lblErrorLog.Text)
+        Assert.Equal("dřívější obsah", File.ReadAllText(kept))
         form.Dispose()
     End Sub
 

@@ -58,7 +58,7 @@ Public Class UpdateCheckTests
     <Fact>
     Public Sub NewerVersionShowsStatusPanelLeadingToAboutPage()
         Using web As New WebStandIn
-            web.Serve("vendor.example", "aktual/vergto.txt", "7.1")
+            web.Serve("vendor.example", "aktual/vergto.txt", "10.0")
             Dim form As Form1 = NewForm()
             Assert.Equal("Novější verze uvolněna", CheckUpdate(form))
             Assert.True(form.panStavProgramu.Visible)
@@ -76,9 +76,13 @@ Public Class UpdateCheckTests
     End Sub
 
     <Fact>
-    Public Sub OlderVersionIsCurrentAndNoServerCannotBeChecked()
+    Public Sub OlderOrSameVersionIsCurrentAndNoServerCannotBeChecked()
         Dim form As Form1
         Using web As New WebStandIn
+            form = NewForm()
+            web.Serve("vendor.example", "aktual/vergto.txt", form.pcverze)
+            Assert.Equal("Program je aktuální", CheckUpdate(form))
+            form.Dispose()
             web.Serve("vendor.example", "aktual/vergto.txt", "6.9")
             form = NewForm()
             Assert.Equal("Program je aktuální", CheckUpdate(form))
