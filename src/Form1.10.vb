@@ -146,7 +146,7 @@ Partial Public Class Form1
         If cbUloženéÚlohy.Text = "" Then KryptonMessageBox.Show("Nejprve vyberte úlohu na smazání", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information) : Exit Sub
         iniTask.DeleteSection(cbUloženéÚlohy.Text)
         KryptonMessageBox.Show("Smazáno", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
-        LoadSvaedTask()
+        LoadSavedTask()
     End Sub
 
     Private Sub KryptonButton9_Click(sender As Object, e As EventArgs) Handles KryptonButton9.Click
@@ -154,7 +154,7 @@ Partial Public Class Form1
         AxWindowsMediaPlayer1.controls.stop()
     End Sub
 
-    Private Sub KryptonCheckButton1_Click_1(sender As Object, e As EventArgs) Handles KryptonCheckButton1.Click
+    Private Sub KryptonCheckButton1_Click(sender As Object, e As EventArgs) Handles KryptonCheckButton1.Click
         If KryptonCheckButton1.Checked = True Then AxWindowsMediaPlayer1.controls.play() Else AxWindowsMediaPlayer1.controls.pause()
     End Sub
 

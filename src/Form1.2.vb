@@ -125,7 +125,7 @@ Partial Public Class Form1
             ' Both buttons start disabled before the saved task list is loaded.
             btnOpen1.Enabled = False
             btnSave2.Enabled = False
-            LoadSvaedTask()
+            LoadSavedTask()
 
         ElseIf XtraTabControl1.SelectedTabPageIndex = 0 Then
 

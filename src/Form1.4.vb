@@ -85,7 +85,7 @@ Partial Public Class Form1
         FinKontrolaAktivace()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timAktualizace.Tick
+    Private Sub timAktualizace_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timAktualizace.Tick
         Try
             timAktualizace.Enabled = False
             bgwAktualizace.RunWorkerAsync()
@@ -132,7 +132,7 @@ Partial Public Class Form1
         setGraphicsEffects = chbGrEff.Checked
         If Not setGraphicsEffects Then SlideAktual_img.AnimationTime = 1 : SlideAktiv_img.AnimationTime = 1 : SlideAktualizace.AnimationTime = 1 : SlideAktivace.AnimationTime = 1 'Zakáže animaci
 
-        LoadSvaedTask()
+        LoadSavedTask()
         XtraTabControl1_SelectedPageChanged(Nothing, Nothing)
     End Sub
 
@@ -140,7 +140,7 @@ Partial Public Class Form1
         panStavProgramu.Visible = False
     End Sub
 
-    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVyřešit.Click
+    Private Sub btnVyřešit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVyřešit.Click
         panStavProgramu.Visible = False
         XtraTabControl1.SelectedTabPageIndex = 5
     End Sub
@@ -321,7 +321,7 @@ Partial Public Class Form1
         timOProgramu.Enabled = True
     End Sub
 
-    Private Sub brnAktualizovat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAktualizovat.Click
+    Private Sub btnAktualizovat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAktualizovat.Click
         Try
             Dim newweb As New WebBrowser
             newweb.Url = New Uri("https://vendor.example/download/gto.exe")
@@ -330,7 +330,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub KryptonButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
+    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
         Try
             Process.Start("http://vendor.example/Kontakt.html")
         Catch ex As Exception

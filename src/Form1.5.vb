@@ -412,7 +412,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub KryptonCheckButton1_Click(sender As Object, e As EventArgs) Handles chbtnProbudit.Click
+    Private Sub chbtnProbudit_Click(sender As Object, e As EventArgs) Handles chbtnProbudit.Click
         If aktivováno = 0 Then
             chbtnVypnout.Checked = True
             chbtnVypnout_Click(Nothing, Nothing)

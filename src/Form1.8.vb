@@ -170,7 +170,7 @@ Partial Public Class Form1
         beCPU.Location = New System.Drawing.Point(pbCPU.Location.X + tbCpuProc.Value, beCPU.Location.Y)
     End Sub
 
-    Private Sub KryptonRadioButton1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rbRAM.CheckedChanged
+    Private Sub rbRAM_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rbRAM.CheckedChanged
         AktivníÚloha(1) = "RAM"
     End Sub
 
@@ -183,7 +183,7 @@ Partial Public Class Form1
 #Region "Uložené úlohy"
 
 
-    Private Sub KryptonGroup7_Panel_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles KryptonGroup7.Paint
+    Private Sub KryptonGroup7_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles KryptonGroup7.Paint
 
     End Sub
 
@@ -225,11 +225,11 @@ Partial Public Class Form1
                 Krypton.Toolkit.KryptonMessageBox.Show("Úloha nebyla uložena", Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
             ' The list is rebuilt whether or not the save succeeded.
-            LoadSvaedTask()
+            LoadSavedTask()
         End If
     End Sub
 
-    Sub LoadSvaedTask()
+    Sub LoadSavedTask()
         cbUloženéÚlohy.Items.Clear()
         ' Every section name in the task file is one saved task.
         For i = 0 To iniTask.GetSectionNames.Count - 1
@@ -291,7 +291,7 @@ Partial Public Class Form1
                     chbtnUpload_Click(Nothing, Nothing)
                 Case "Probudit"
                     chbtnProbudit.Checked = True
-                    KryptonCheckButton1_Click(Nothing, Nothing)
+                    chbtnProbudit_Click(Nothing, Nothing)
                 Case "MonitorV"
                     chbtnMonitorV.Checked = True
                     chbtnMonitorV_Click(Nothing, Nothing)
