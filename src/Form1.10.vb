@@ -173,7 +173,7 @@ Partial Public Class Form1
 
     Private Sub timPlayer_Tick(sender As Object, e As EventArgs) Handles timPlayer.Tick
         If ProgressBarControl1.Properties.Maximum = 10 Then
-            ProgressBarControl1.Properties.Maximum = AxWindowsMediaPlayer1.controls.currentItem.duration.ToString
+            ProgressBarControl1.Properties.Maximum = AxWindowsMediaPlayer1.controls.currentItem.duration
             lblPlayerName.Text = AxWindowsMediaPlayer1.controls.currentItem.name
         End If
         Dim retezceHod(3) As String

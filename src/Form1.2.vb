@@ -36,7 +36,7 @@ Partial Public Class Form1
         ' The state value is passed unchanged as the lParam of SC_MONITORPOWER, so MonitorState
         ' values must match what that command expects. The message goes to window handle -1, not
         ' to a window of this form.
-        Form1.SendMessage(-1, Form1.WM_SYSCOMMAND, Form1.SC_MONITORPOWER, state)
+        SendMessage(-1, WM_SYSCOMMAND, SC_MONITORPOWER, state)
     End Sub
 
     'Spustění spořiče

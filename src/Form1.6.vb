@@ -16,7 +16,6 @@ Partial Public Class Form1
     ''' slots are written before the checks, so they change even when the start is refused.
     ''' </summary>
     Private Sub btnStart_Click(sender As Object, e As EventArgs) Handles btnStart.Click
-        Dim nix As Color
         ' Each check adds a new line and message after this prefix. When errors are shown, the
         ' prefix and its first line break are removed.
         lblErrorLog.Text = "Error:" 'reset error logu
@@ -88,8 +87,8 @@ Partial Public Class Form1
                 ' Converts the total back into hours, minutes and seconds. Int drops the fraction:
                 ' 5475 / 3600 = 1.52 gives 1 h, (5475 - 3600) / 60 = 31.25 gives 31 min, and 5475
                 ' - 3600 - 1860 leaves 15 s, so the boxes show 1:31:15.
-                tbCdHour.Text = Int(CStr(CountdownSeconds / 3600))
-                tbCdMin.Text = Int(CStr((CountdownSeconds - Int(tbCdHour.Text) * 3600) / 60))
+                tbCdHour.Text = Int(CountdownSeconds / 3600)
+                tbCdMin.Text = Int((CountdownSeconds - Int(tbCdHour.Text) * 3600) / 60)
                 tbCdSec.Text = CountdownSeconds - tbCdHour.Text * 3600 - tbCdMin.Text * 60
 
                 ' The Integer is stored as text in the string slot.
@@ -130,7 +129,6 @@ Partial Public Class Form1
                 ' comparisons below convert the text to a number, so both 0 and negative values
                 ' are rejected.
                 WUtimer = CInt(tbUpř1.Text)
-                WUtimer = CInt(WUtimer / 3)
                 If tbUpř1.Text = 0 Then
                     lblErrorLog.Text = lblErrorLog.Text & vbNewLine & "Nelze zadat probuzení za 0 minut"
                 ElseIf tbUpř1.Text < 0 Then
@@ -143,7 +141,7 @@ Partial Public Class Form1
         ElseIf AktivníÚloha(0) = "Upload" Then
             ' On a failed check the upload branch shows the log and leaves the sub here, so the
             ' password prompt below is only reached when nothing has been logged so far.
-            If Not (lblErrorLog.Text.Length < 8 & vbNewLine) Then
+            If Not (lblErrorLog.Text.Length < 8) Then
                 lblErrorLog.Text = lblErrorLog.Text.Replace("Error:" & vbNewLine, "")
                 KryptonGroup2.StateCommon.Border.Color1 = Color.Red
                 lblErrorLog.Visible = True : KryptonLinkLabel5.Visible = True : KryptonLabel31.Visible = True
@@ -198,14 +196,13 @@ Partial Public Class Form1
                 Try
                     Dim Wtimer As Integer
                     Wtimer = CInt(tbUpř3.Text)
-                    Wtimer = CInt(Wtimer / 3)
                 Catch ex As Exception
                     lblErrorLog.Text = lblErrorLog.Text & vbNewLine & "Odpočet ukončení programu je chybný"
                 End Try
             End If
         End If
 
-        If Not (lblErrorLog.Text.Length < 8 & vbNewLine) Then
+        If Not (lblErrorLog.Text.Length < 8) Then
             ' Leaves only the message lines, one per failed check.
             lblErrorLog.Text = lblErrorLog.Text.Replace("Error:" & vbNewLine, "")
             KryptonGroup2.StateCommon.Border.Color1 = Color.Red
@@ -215,8 +212,7 @@ Partial Public Class Form1
         Else
             lblErrorLog.Visible = False
             lblErrorLog.Text = ""
-            ' nix is never assigned, so it holds the default Color, Color.Empty.
-            KryptonGroup2.StateCommon.Border.Color1 = nix
+            KryptonGroup2.StateCommon.Border.Color1 = Color.Empty
             KryptonLinkLabel5.Visible = False
             KryptonLabel31.Visible = False
             ProgressBar1.Enabled = True

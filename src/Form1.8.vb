@@ -323,8 +323,8 @@ Partial Public Class Form1
                 ' Splits the seconds into hours, minutes and seconds. For example, 3725 gives 1 h,
                 ' (3725 - 3600) / 60 = 2 min, and 3725 - 3600 - 120 = 5 s. Int floors each
                 ' quotient.
-                tbCdHour.Text = Int(CStr(sekundy / 3600))
-                tbCdMin.Text = Int(CStr((sekundy - (Int(tbCdHour.Text) * 3600)) / 60))
+                tbCdHour.Text = Int(sekundy / 3600)
+                tbCdMin.Text = Int((sekundy - (Int(tbCdHour.Text) * 3600)) / 60)
                 ' Relies on implicit conversion of the textbox text back to numbers.
                 tbCdSec.Text = (sekundy - (tbCdHour.Text * 3600)) - (tbCdMin.Text * 60)
             Case "CPU"

@@ -21,25 +21,25 @@ Partial Public Class Form1
         Me.cbUloženéÚlohy.Text = Nothing
         Me.cbUloženéÚlohy.Text = Me.uu02Start.Text
         ' AktivníÚloha is read only after the combo text is set, so it reflects any update that
-        ' change causes. Index 0 holds the action and index 1 the condition kind. Chr(13) &
-        ' Chr(10) puts the value on a second line under the heading.
-        Me.lblUUAkce.Text = "Akce" & Chr(13) & Chr(10) & AktivníÚloha(0)
+        ' change causes. Index 0 holds the action and index 1 the condition kind. vbNewLine puts
+        ' the value on a second line under the heading.
+        Me.lblUUAkce.Text = "Akce" & vbNewLine & AktivníÚloha(0)
         ' The condition kind is matched as an exact string, and the detail text comes from the
         ' edit fields, not from AktivníÚloha. The panel therefore shows what those fields hold
         ' now.
         If AktivníÚloha(1) = "Čas" Then
-            Me.lblUUPodmínka.Text = "Čas" & Chr(13) & Chr(10) & Me.tbČasČas.Text
+            Me.lblUUPodmínka.Text = "Čas" & vbNewLine & Me.tbČasČas.Text
         ElseIf AktivníÚloha(1) = "Datum a čas" Then
-            Me.lblUUPodmínka.Text = "Datum a čas" & Chr(13) & Chr(10) & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
+            Me.lblUUPodmínka.Text = "Datum a čas" & vbNewLine & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
         ElseIf AktivníÚloha(1) = "Odpočet" Then
             ' The three fields are joined as typed, so 1, 30 and 0 give "1hod 30min 0sec". An
             ' empty field leaves its number out but keeps the unit.
-            Me.lblUUPodmínka.Text = "Odpočet" & Chr(13) & Chr(10) & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
+            Me.lblUUPodmínka.Text = "Odpočet" & vbNewLine & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
         ElseIf AktivníÚloha(1) = "CPU" Then
             ' The two values are joined with their units, so 80 and 30 give "80% na 30sec".
-            Me.lblUUPodmínka.Text = "Využití procesoru" & Chr(13) & Chr(10) & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití procesoru" & vbNewLine & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
         ElseIf AktivníÚloha(1) = "RAM" Then
-            Me.lblUUPodmínka.Text = "Využití operační paměti" & Chr(13) & Chr(10) & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití operační paměti" & vbNewLine & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
         Else
             ' Any other kind, including an empty one, leaves the condition label blank while the
             ' action label is still filled.
@@ -73,17 +73,17 @@ Partial Public Class Form1
         ' Clearing first makes reselecting the same task still change the combo text.
         Me.cbUloženéÚlohy.Text = Nothing
         Me.cbUloženéÚlohy.Text = Me.uu03Start.Text
-        Me.lblUUAkce.Text = "Akce" & Chr(13) & Chr(10) & AktivníÚloha(0)
+        Me.lblUUAkce.Text = "Akce" & vbNewLine & AktivníÚloha(0)
         If AktivníÚloha(1) = "Čas" Then
-            Me.lblUUPodmínka.Text = "Čas" & Chr(13) & Chr(10) & Me.tbČasČas.Text
+            Me.lblUUPodmínka.Text = "Čas" & vbNewLine & Me.tbČasČas.Text
         ElseIf AktivníÚloha(1) = "Datum a čas" Then
-            Me.lblUUPodmínka.Text = "Datum a čas" & Chr(13) & Chr(10) & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
+            Me.lblUUPodmínka.Text = "Datum a čas" & vbNewLine & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
         ElseIf AktivníÚloha(1) = "Odpočet" Then
-            Me.lblUUPodmínka.Text = "Odpočet" & Chr(13) & Chr(10) & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
+            Me.lblUUPodmínka.Text = "Odpočet" & vbNewLine & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
         ElseIf AktivníÚloha(1) = "CPU" Then
-            Me.lblUUPodmínka.Text = "Využití procesoru" & Chr(13) & Chr(10) & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití procesoru" & vbNewLine & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
         ElseIf AktivníÚloha(1) = "RAM" Then
-            Me.lblUUPodmínka.Text = "Využití operační paměti" & Chr(13) & Chr(10) & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití operační paměti" & vbNewLine & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
         Else
             Me.lblUUPodmínka.Text = Nothing
         End If
@@ -111,17 +111,17 @@ Partial Public Class Form1
         ' Clearing first makes reselecting the same task still change the combo text.
         Me.cbUloženéÚlohy.Text = Nothing
         Me.cbUloženéÚlohy.Text = Me.uu04Start.Text
-        Me.lblUUAkce.Text = "Akce" & Chr(13) & Chr(10) & AktivníÚloha(0)
+        Me.lblUUAkce.Text = "Akce" & vbNewLine & AktivníÚloha(0)
         If AktivníÚloha(1) = "Čas" Then
-            Me.lblUUPodmínka.Text = "Čas" & Chr(13) & Chr(10) & Me.tbČasČas.Text
+            Me.lblUUPodmínka.Text = "Čas" & vbNewLine & Me.tbČasČas.Text
         ElseIf AktivníÚloha(1) = "Datum a čas" Then
-            Me.lblUUPodmínka.Text = "Datum a čas" & Chr(13) & Chr(10) & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
+            Me.lblUUPodmínka.Text = "Datum a čas" & vbNewLine & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
         ElseIf AktivníÚloha(1) = "Odpočet" Then
-            Me.lblUUPodmínka.Text = "Odpočet" & Chr(13) & Chr(10) & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
+            Me.lblUUPodmínka.Text = "Odpočet" & vbNewLine & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
         ElseIf AktivníÚloha(1) = "CPU" Then
-            Me.lblUUPodmínka.Text = "Využití procesoru" & Chr(13) & Chr(10) & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití procesoru" & vbNewLine & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
         ElseIf AktivníÚloha(1) = "RAM" Then
-            Me.lblUUPodmínka.Text = "Využití operační paměti" & Chr(13) & Chr(10) & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití operační paměti" & vbNewLine & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
         Else
             Me.lblUUPodmínka.Text = Nothing
         End If
@@ -149,17 +149,17 @@ Partial Public Class Form1
         ' Clearing first makes reselecting the same task still change the combo text.
         Me.cbUloženéÚlohy.Text = Nothing
         Me.cbUloženéÚlohy.Text = Me.uu05Start.Text
-        Me.lblUUAkce.Text = "Akce" & Chr(13) & Chr(10) & AktivníÚloha(0)
+        Me.lblUUAkce.Text = "Akce" & vbNewLine & AktivníÚloha(0)
         If AktivníÚloha(1) = "Čas" Then
-            Me.lblUUPodmínka.Text = "Čas" & Chr(13) & Chr(10) & Me.tbČasČas.Text
+            Me.lblUUPodmínka.Text = "Čas" & vbNewLine & Me.tbČasČas.Text
         ElseIf AktivníÚloha(1) = "Datum a čas" Then
-            Me.lblUUPodmínka.Text = "Datum a čas" & Chr(13) & Chr(10) & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
+            Me.lblUUPodmínka.Text = "Datum a čas" & vbNewLine & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
         ElseIf AktivníÚloha(1) = "Odpočet" Then
-            Me.lblUUPodmínka.Text = "Odpočet" & Chr(13) & Chr(10) & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
+            Me.lblUUPodmínka.Text = "Odpočet" & vbNewLine & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
         ElseIf AktivníÚloha(1) = "CPU" Then
-            Me.lblUUPodmínka.Text = "Využití procesoru" & Chr(13) & Chr(10) & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití procesoru" & vbNewLine & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
         ElseIf AktivníÚloha(1) = "RAM" Then
-            Me.lblUUPodmínka.Text = "Využití operační paměti" & Chr(13) & Chr(10) & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití operační paměti" & vbNewLine & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
         Else
             Me.lblUUPodmínka.Text = Nothing
         End If
@@ -187,17 +187,17 @@ Partial Public Class Form1
         ' Clearing first makes reselecting the same task still change the combo text.
         Me.cbUloženéÚlohy.Text = Nothing
         Me.cbUloženéÚlohy.Text = Me.uu06Start.Text
-        Me.lblUUAkce.Text = "Akce" & Chr(13) & Chr(10) & AktivníÚloha(0)
+        Me.lblUUAkce.Text = "Akce" & vbNewLine & AktivníÚloha(0)
         If AktivníÚloha(1) = "Čas" Then
-            Me.lblUUPodmínka.Text = "Čas" & Chr(13) & Chr(10) & Me.tbČasČas.Text
+            Me.lblUUPodmínka.Text = "Čas" & vbNewLine & Me.tbČasČas.Text
         ElseIf AktivníÚloha(1) = "Datum a čas" Then
-            Me.lblUUPodmínka.Text = "Datum a čas" & Chr(13) & Chr(10) & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
+            Me.lblUUPodmínka.Text = "Datum a čas" & vbNewLine & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
         ElseIf AktivníÚloha(1) = "Odpočet" Then
-            Me.lblUUPodmínka.Text = "Odpočet" & Chr(13) & Chr(10) & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
+            Me.lblUUPodmínka.Text = "Odpočet" & vbNewLine & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
         ElseIf AktivníÚloha(1) = "CPU" Then
-            Me.lblUUPodmínka.Text = "Využití procesoru" & Chr(13) & Chr(10) & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití procesoru" & vbNewLine & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
         ElseIf AktivníÚloha(1) = "RAM" Then
-            Me.lblUUPodmínka.Text = "Využití operační paměti" & Chr(13) & Chr(10) & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití operační paměti" & vbNewLine & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
         Else
             Me.lblUUPodmínka.Text = Nothing
         End If
@@ -225,17 +225,17 @@ Partial Public Class Form1
         ' Clearing first makes reselecting the same task still change the combo text.
         Me.cbUloženéÚlohy.Text = Nothing
         Me.cbUloženéÚlohy.Text = Me.uu07Start.Text
-        Me.lblUUAkce.Text = "Akce" & Chr(13) & Chr(10) & AktivníÚloha(0)
+        Me.lblUUAkce.Text = "Akce" & vbNewLine & AktivníÚloha(0)
         If AktivníÚloha(1) = "Čas" Then
-            Me.lblUUPodmínka.Text = "Čas" & Chr(13) & Chr(10) & Me.tbČasČas.Text
+            Me.lblUUPodmínka.Text = "Čas" & vbNewLine & Me.tbČasČas.Text
         ElseIf AktivníÚloha(1) = "Datum a čas" Then
-            Me.lblUUPodmínka.Text = "Datum a čas" & Chr(13) & Chr(10) & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
+            Me.lblUUPodmínka.Text = "Datum a čas" & vbNewLine & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
         ElseIf AktivníÚloha(1) = "Odpočet" Then
-            Me.lblUUPodmínka.Text = "Odpočet" & Chr(13) & Chr(10) & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
+            Me.lblUUPodmínka.Text = "Odpočet" & vbNewLine & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
         ElseIf AktivníÚloha(1) = "CPU" Then
-            Me.lblUUPodmínka.Text = "Využití procesoru" & Chr(13) & Chr(10) & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití procesoru" & vbNewLine & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
         ElseIf AktivníÚloha(1) = "RAM" Then
-            Me.lblUUPodmínka.Text = "Využití operační paměti" & Chr(13) & Chr(10) & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití operační paměti" & vbNewLine & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
         Else
             Me.lblUUPodmínka.Text = Nothing
         End If
@@ -263,17 +263,17 @@ Partial Public Class Form1
         ' Clearing first makes reselecting the same task still change the combo text.
         Me.cbUloženéÚlohy.Text = Nothing
         Me.cbUloženéÚlohy.Text = Me.uu08Start.Text
-        Me.lblUUAkce.Text = "Akce" & Chr(13) & Chr(10) & AktivníÚloha(0)
+        Me.lblUUAkce.Text = "Akce" & vbNewLine & AktivníÚloha(0)
         If AktivníÚloha(1) = "Čas" Then
-            Me.lblUUPodmínka.Text = "Čas" & Chr(13) & Chr(10) & Me.tbČasČas.Text
+            Me.lblUUPodmínka.Text = "Čas" & vbNewLine & Me.tbČasČas.Text
         ElseIf AktivníÚloha(1) = "Datum a čas" Then
-            Me.lblUUPodmínka.Text = "Datum a čas" & Chr(13) & Chr(10) & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
+            Me.lblUUPodmínka.Text = "Datum a čas" & vbNewLine & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
         ElseIf AktivníÚloha(1) = "Odpočet" Then
-            Me.lblUUPodmínka.Text = "Odpočet" & Chr(13) & Chr(10) & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
+            Me.lblUUPodmínka.Text = "Odpočet" & vbNewLine & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
         ElseIf AktivníÚloha(1) = "CPU" Then
-            Me.lblUUPodmínka.Text = "Využití procesoru" & Chr(13) & Chr(10) & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití procesoru" & vbNewLine & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
         ElseIf AktivníÚloha(1) = "RAM" Then
-            Me.lblUUPodmínka.Text = "Využití operační paměti" & Chr(13) & Chr(10) & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití operační paměti" & vbNewLine & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
         Else
             Me.lblUUPodmínka.Text = Nothing
         End If
@@ -301,17 +301,17 @@ Partial Public Class Form1
         ' Clearing first makes reselecting the same task still change the combo text.
         Me.cbUloženéÚlohy.Text = Nothing
         Me.cbUloženéÚlohy.Text = Me.uu09Start.Text
-        Me.lblUUAkce.Text = "Akce" & Chr(13) & Chr(10) & AktivníÚloha(0)
+        Me.lblUUAkce.Text = "Akce" & vbNewLine & AktivníÚloha(0)
         If AktivníÚloha(1) = "Čas" Then
-            Me.lblUUPodmínka.Text = "Čas" & Chr(13) & Chr(10) & Me.tbČasČas.Text
+            Me.lblUUPodmínka.Text = "Čas" & vbNewLine & Me.tbČasČas.Text
         ElseIf AktivníÚloha(1) = "Datum a čas" Then
-            Me.lblUUPodmínka.Text = "Datum a čas" & Chr(13) & Chr(10) & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
+            Me.lblUUPodmínka.Text = "Datum a čas" & vbNewLine & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
         ElseIf AktivníÚloha(1) = "Odpočet" Then
-            Me.lblUUPodmínka.Text = "Odpočet" & Chr(13) & Chr(10) & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
+            Me.lblUUPodmínka.Text = "Odpočet" & vbNewLine & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
         ElseIf AktivníÚloha(1) = "CPU" Then
-            Me.lblUUPodmínka.Text = "Využití procesoru" & Chr(13) & Chr(10) & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití procesoru" & vbNewLine & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
         ElseIf AktivníÚloha(1) = "RAM" Then
-            Me.lblUUPodmínka.Text = "Využití operační paměti" & Chr(13) & Chr(10) & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití operační paměti" & vbNewLine & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
         Else
             Me.lblUUPodmínka.Text = Nothing
         End If
@@ -339,17 +339,17 @@ Partial Public Class Form1
         ' Clearing first makes reselecting the same task still change the combo text.
         Me.cbUloženéÚlohy.Text = Nothing
         Me.cbUloženéÚlohy.Text = Me.uu10Start.Text
-        Me.lblUUAkce.Text = "Akce" & Chr(13) & Chr(10) & AktivníÚloha(0)
+        Me.lblUUAkce.Text = "Akce" & vbNewLine & AktivníÚloha(0)
         If AktivníÚloha(1) = "Čas" Then
-            Me.lblUUPodmínka.Text = "Čas" & Chr(13) & Chr(10) & Me.tbČasČas.Text
+            Me.lblUUPodmínka.Text = "Čas" & vbNewLine & Me.tbČasČas.Text
         ElseIf AktivníÚloha(1) = "Datum a čas" Then
-            Me.lblUUPodmínka.Text = "Datum a čas" & Chr(13) & Chr(10) & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
+            Me.lblUUPodmínka.Text = "Datum a čas" & vbNewLine & Me.tbDatumDatum.Text & " " & Me.tbDatumČas.Text
         ElseIf AktivníÚloha(1) = "Odpočet" Then
-            Me.lblUUPodmínka.Text = "Odpočet" & Chr(13) & Chr(10) & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
+            Me.lblUUPodmínka.Text = "Odpočet" & vbNewLine & Me.tbCdHour.Text & "hod " & Me.tbCdMin.Text & "min " & Me.tbCdSec.Text & "sec"
         ElseIf AktivníÚloha(1) = "CPU" Then
-            Me.lblUUPodmínka.Text = "Využití procesoru" & Chr(13) & Chr(10) & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití procesoru" & vbNewLine & Me.tbCpuProc.Value & "% na " & Me.tbCpuSec.Value & "sec"
         ElseIf AktivníÚloha(1) = "RAM" Then
-            Me.lblUUPodmínka.Text = "Využití operační paměti" & Chr(13) & Chr(10) & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
+            Me.lblUUPodmínka.Text = "Využití operační paměti" & vbNewLine & Me.tbRamProc.Value & "% na " & Me.tbRamSec.Value & "sec"
         Else
             Me.lblUUPodmínka.Text = Nothing
         End If
