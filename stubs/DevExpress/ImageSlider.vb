@@ -1,7 +1,8 @@
 ' Stands in for the DevExpress image slider (DevExpress.XtraEditors.Controls.ImageSlider and
-' DevExpress.Utils.Drawing.ImageLayoutMode), which no package registry here serves. Written from
-' the program's callers in src/ (Form1.4.Designer.vb, Form1.5.designer.vb, Form1.2.vb,
-' Form1.4.vb, Form1.5.vb, Form1.10.vb).
+' DevExpress.Utils.Drawing.ImageLayoutMode), which no package registry here serves. Written from the
+' program's callers in src/ (Form1.ConditionsAndPagesLayout.Designer.vb,
+' Form1.ActivationLayout.Designer.vb, Form1.TabChange.vb, Form1.UpdateAndActivation.vb,
+' Form1.SettingsAndActions.vb, Form1.PlayerAndWakeUp.vb).
 ' The slider shows one image of Images at a time. SlideNext and SlidePrev step to the next or
 ' previous image and stop at the last or first one; they work while the control is disabled
 ' (the designer disables every slider, and the program still slides them). Adding to an empty

@@ -1,7 +1,9 @@
 ' Stands in for the DevExpress progress bars (DevExpress.XtraEditors and their settings objects in
 ' DevExpress.XtraEditors.Repository), which no package registry here serves. Written from the
-' program's callers in src/ (Form1.Designer.vb, Form1.2.Designer.vb, Form1.3.Designer.vb,
-' Form1.4.Designer.vb, Form1.5.designer.vb, Form1.7.vb, Form1.8.vb, Form1.10.vb).
+' program's callers in src/ (Form1.Designer.vb, Form1.SavedTasksLayout.Designer.vb,
+' Form1.ActionsLayout.Designer.vb, Form1.ConditionsAndPagesLayout.Designer.vb,
+' Form1.ActivationLayout.Designer.vb, Form1.TaskRun.vb, Form1.StopAndSavedTasks.vb,
+' Form1.PlayerAndWakeUp.vb).
 ' A ProgressBarControl's Text is its position as a number ("57"), kept between
 ' Properties.Minimum and Properties.Maximum.
 

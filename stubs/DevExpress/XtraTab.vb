@@ -1,6 +1,6 @@
 ' Stands in for the DevExpress tab control (DevExpress.XtraTab), which no package registry here
-' serves. Written from the program's callers in src/ (Form1.Designer.vb, Form1.2.vb, Form1.4.vb,
-' Form1.6.vb, Form1.7.vb, Form1.8.vb).
+' serves. Written from the program's callers in src/ (Form1.Designer.vb, Form1.TabChange.vb,
+' Form1.UpdateAndActivation.vb, Form1.Start.vb, Form1.TaskRun.vb, Form1.StopAndSavedTasks.vb).
 ' A page's index counts every page in TabPages, hidden ones too: a page with PageVisible = False
 ' gets no header but keeps its place, so the pages after it keep their indices. Only the selected
 ' page is shown, filling the area below a row of headers. A header click selects its page unless

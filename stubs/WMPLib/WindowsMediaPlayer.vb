@@ -1,7 +1,8 @@
 ' Stands in for WMPLib.WindowsMediaPlayer (Windows Media Player), which no package registry here
 ' serves. Audio output is a device, so it plays no sound: it keeps the play state, and reads the
-' title and duration of the file with the TagLibSharp package, so the player panel shows real values.
-' Written from the program's callers in src/ (Form1.vb, Form1.7.vb, Form1.10.vb).
+' title and duration of the file with the TagLibSharp package, so the player panel shows real
+' values. Written from the program's callers in src/ (Form1.vb, Form1.TaskRun.vb,
+' Form1.PlayerAndWakeUp.vb).
 
 Namespace WMPLib
 

@@ -1,7 +1,7 @@
-' Stands in for Microsoft.WindowsAPICodePack.Taskbar, which no package registry here serves.
-' The Windows taskbar is a host, not something this machine has: the stand-in keeps the
-' progress state and the jump list it is given, so they can be read back.
-' Written from the program's callers in src/ (Form1.5.vb, Form1.6.vb, Form1.7.vb, Form1.8.vb).
+' Stands in for Microsoft.WindowsAPICodePack.Taskbar, which no package registry here serves. The
+' Windows taskbar is a host, not something this machine has: the stand-in keeps the progress state
+' and the jump list it is given, so they can be read back. Written from the program's callers in
+' src/ (Form1.SettingsAndActions.vb, Form1.Start.vb, Form1.TaskRun.vb, Form1.StopAndSavedTasks.vb).
 
 Namespace Microsoft.WindowsAPICodePack.Taskbar
 
