@@ -213,13 +213,13 @@ Partial Public Class Form1
     Public Sub SetTimer(ByVal Interval As Long, ByVal Power_State As PowerState)
 
         Dim dueTime As Long = -Interval * SECONDS
-        handle = CreateWaitableTimer(IntPtr.Zero, True, "WaitableTimer")
+        timerHandle = CreateWaitableTimer(IntPtr.Zero, True, "WaitableTimer")
 
         ' Nastavení casovace
         Dim TimerComplete = New TimerCompleteDelegate(AddressOf TimerCompleted)
 
         ' Activace
-        SetWaitableTimer(handle, dueTime, 0, TimerComplete, IntPtr.Zero, True)
+        SetWaitableTimer(timerHandle, dueTime, 0, TimerComplete, IntPtr.Zero, True)
 
         ' Thread 1: Asynchronní vlákno k nastavení režimu napájení
         Dim SetSuspendStateThread = New Thread(New ParameterizedThreadStart(AddressOf ChangeSystemState))
@@ -241,7 +241,7 @@ Partial Public Class Form1
     Private Sub WaitTimer()
         ' Time-out sleep
         SleepEx(UInteger.MaxValue, True)
-        CloseHandle(handle)
+        CloseHandle(timerHandle)
 
         RaiseEvent OnTimerCompleted()
     End Sub

@@ -30,7 +30,7 @@ Partial Public Class Form1
     Dim povolitStart As Boolean = True
     Public netverze As String
     Dim processStart As Process
-    Private Shadows handle As IntPtr
+    Private timerHandle As IntPtr
 
     Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hWnd As Integer, ByVal Msg As UInteger, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
     Private Declare Function GetDesktopWindow Lib "user32" () As Integer
